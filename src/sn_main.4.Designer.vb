@@ -1,0 +1,61 @@
+Partial Class sn_main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ll_glutes_5_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox31 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_4_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox30 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox29 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox28 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_glutes_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox27 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_hamstrings_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox35 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_hamstrings_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox34 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_hamstrings_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox33 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox36 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_neck_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox38 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_neck_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox36 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox35 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_neck_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox37 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox39 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_quadriceps_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox41 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_quadriceps_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox40 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox37 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_quadriceps_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox39 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox42 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_shoulders_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox44 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox41 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_shoulders_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox43 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_shoulders_1_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox42 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox45 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_triceps_3_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox47 As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox44 As System.Windows.Forms.GroupBox
+    Friend WithEvents ll_triceps_2_a As System.Windows.Forms.LinkLabel
+    Friend WithEvents RichTextBox46 As System.Windows.Forms.RichTextBox
+
+End Class
