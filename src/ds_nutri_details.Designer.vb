@@ -633,3 +633,23 @@ Public Class ds_nutri_details
         End Property
     End Class
 End Class
+
+Namespace ds_nutri_detailsTableAdapters
+    
+    '''<summary>
+    '''Fills DataTable_FoodNutriDetails with the nutrients of one food, ordered by GRP_CODE so that
+    '''each nutrient group comes as one run.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class DataTable_FoodNutriDetailsTableAdapter
+        Inherits Global.ZenraRen.SqliteTableAdapter
+        
+        Public Overridable Function Fill(ByVal dataTable As ds_nutri_details.DataTable_FoodNutriDetailsDataTable, ByVal NDB_No As String) As Integer
+            Return Me.FillTable(dataTable, "SELECT m.GRP_CODE, m.""DESC"" AS GRP_MST_DESC, d.NutrDesc, d.Units, n.Nutr_Val FROM NUT_DATA n"& _ 
+                " JOIN NUTR_DEF d ON d.Nutr_No = n.Nutr_No JOIN GRP_MST m ON m.GRP_CODE = d.GRP_CODE"& _ 
+                " WHERE n.NDB_No = @NDB_No ORDER BY m.GRP_CODE, d.SR_Order",  _
+                New Global.Mono.Data.Sqlite.SqliteParameter("@NDB_No", NDB_No))
+        End Function
+    End Class
+End Namespace

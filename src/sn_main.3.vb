@@ -5,8 +5,6 @@ Imports Microsoft.Win32
 Partial Public Class sn_main
     Inherits System.Windows.Forms.Form
 
-    Const c_reg_folder As String = "SOFTWARE\ValvoVo"
-
     Private Function f_is_registered() As Boolean
 
         Dim ls_email As String
@@ -302,7 +300,7 @@ L0:
             l_node = e.Node.Nodes.Item(0)
         End If
 
-        For Each l_tabpage In tc_main.TabPages
+        For Each l_tabpage In tc_main.TabPages.Cast(Of TabPage).ToList()
             If l_tabpage.Text = l_node.Text Then
                 l_tabpage.Parent = tc_main
                 tc_hidden.SelectedTab = l_tabpage
@@ -311,7 +309,7 @@ L0:
             End If
         Next
 
-        For Each l_tabpage In tc_hidden.TabPages
+        For Each l_tabpage In tc_hidden.TabPages.Cast(Of TabPage).ToList()
             If l_tabpage.Text = l_node.Text Then
                 l_tabpage.Parent = tc_main
                 tc_main.SelectedTab = l_tabpage
