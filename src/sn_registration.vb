@@ -65,6 +65,10 @@ Public Class sn_registration
         Dim initdate As Date       'Captures the date the system stores as when the software was first installed.
         Dim days As TimeSpan       'Captures the days between install and launch.
 
+        ' Under Mono, Application.Exit closes and disposes sn_main before this form's FormClosing
+        ' runs, and reading sn_main here would make a new one: the program is ending anyway.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
+
         ' The stored value must be a date string CDate can read in the current culture, or the
         ' conversion throws.
         initdate = CDate(sn_main.f_get_registry_key(c_reg_key_initdate))
