@@ -20,7 +20,7 @@ Partial Public Class sn_main
             End If
         End If
 
-        f_del_registry_key(c_reg_key_regcode)
+        f_del_registry_key(f_simple_encrypt(c_reg_key_regcode))
         Return False
 
     End Function

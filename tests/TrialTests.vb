@@ -20,7 +20,7 @@ Public Class TrialTests
     <Fact>
     Public Sub TheDaysLeftCountFromTheStoredInstallDate()
         Ui.Run(Sub()
-                   Ui.StartProgram(installedDaysAgo:=10)
+                   Ui.StartProgram(Sub() Ui.Store("InitDateSNM", Today.AddDays(-10)))
 
                    Assert.Equal("You have 20 days remaining!", Ui.Forms.sn_registration.lbl_trail.Text)
                    Assert.False(Ui.Forms.sn_main.Enabled)
@@ -32,7 +32,7 @@ Public Class TrialTests
     <InlineData(False)>
     Public Sub AnExpiredTrialOffersOnlyExitAndClosingTheDialogEndsTheProgram(ByVal pressExit As Boolean)
         Ui.Run(Sub()
-                   Ui.StartProgram(installedDaysAgo:=31)
+                   Ui.StartProgram(Sub() Ui.Store("InitDateSNM", Today.AddDays(-31)))
                    With Ui.Forms.sn_registration
                        Assert.Equal("Your trial period has expired!", .lbl_trail.Text)
                        Assert.True(.btn_exit.Visible)
@@ -63,6 +63,20 @@ Public Class TrialTests
                    End With
                    Assert.Equal("", Ui.Forms.sn_main.f_get_registry_key("RegCodeSNM"))
                    Assert.Equal("", Ui.Forms.sn_main.f_get_registry_key("RegEmailSNM"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AStoredWrongPairIsNoRegistrationAndItsCodeIsDropped()
+        Ui.Run(Sub()
+                   Ui.StartProgram(Sub()
+                                       Ui.Store("RegEmailSNM", "user@example.comSNM")
+                                       Ui.Store("RegCodeSNM", "not the code")
+                                   End Sub)
+
+                   Assert.Equal("You have 30 days remaining!", Ui.Forms.sn_registration.lbl_trail.Text)
+                   Assert.False(Ui.Forms.sn_main.Enabled)
+                   Assert.Equal("", Ui.Forms.sn_main.f_get_registry_key("RegCodeSNM"))
                End Sub)
     End Sub
 

@@ -54,10 +54,10 @@ Friend Module Ui
     End Property
 
     ''' <summary>
-    ''' Closes every form, removes the program's registry key, stores an install date that many
-    ''' days back if one is given, and starts the program as My.Application does.
+    ''' Closes every form, removes the program's registry key, lets the test store what it needs
+    ''' there, and starts the program as My.Application does.
     ''' </summary>
-    Public Sub StartProgram(Optional ByVal installedDaysAgo As Integer = -1)
+    Public Sub StartProgram(Optional ByVal prepare As Action = Nothing)
         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
             form.Dispose()
         Next
@@ -67,16 +67,21 @@ Friend Module Ui
         Forms.sn_animation_216x288 = Nothing
         Forms.sn_animation_288x216 = Nothing
         Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\ExampleVendor", False)
-        If installedDaysAgo >= 0 Then
-            With Forms.sn_main
-                .f_set_registry_key(.f_simple_encrypt("InitDateSNM"), .f_simple_encrypt(Today.AddDays(-installedDaysAgo)))
-            End With
-        End If
+        If prepare IsNot Nothing Then prepare()
         Dim program As New Global.ZenraRen.My.MyApplication()
         GetType(Global.ZenraRen.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(program, Nothing)
         Dim mainForm As Form = CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(program), Form)
         mainForm.Show()
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Stores a value in the registry as the program stores it.
+    ''' </summary>
+    Public Sub Store(ByVal name As String, ByVal value As String)
+        With Forms.sn_main
+            .f_set_registry_key(.f_simple_encrypt(name), .f_simple_encrypt(value))
+        End With
     End Sub
 
     ''' <summary>
