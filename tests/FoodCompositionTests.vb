@@ -19,9 +19,7 @@ Public Class FoodCompositionTests
     <Fact>
     Public Sub ChoosingAFoodShowsItsNutrientsInOneGroupARun()
         Ui.Run(Sub()
-                   Ui.StartTrial()
-                   Ui.Choose("Nutrition", "Food Composition")
-                   Ui.Forms.sn_main.cb_fd_group.SelectedValue = "0900"
+                   ChooseFruits()
 
                    Ui.Forms.sn_main.lb_food_item.SelectedValue = "09040"
 
@@ -38,9 +36,7 @@ Public Class FoodCompositionTests
     <Fact>
     Public Sub QuickSearchRefillsTheListByNameAcrossGroupsWhenTheTimerTicks()
         Ui.Run(Sub()
-                   Ui.StartTrial()
-                   Ui.Choose("Nutrition", "Food Composition")
-                   Ui.Forms.sn_main.cb_fd_group.SelectedValue = "0900"
+                   ChooseFruits()
 
                    Type(Ui.Forms.sn_main.txt_quick_search, "cheese")
                    Assert.True(Ui.Forms.sn_main.tmr_sn.Enabled)
@@ -56,9 +52,7 @@ Public Class FoodCompositionTests
     <Fact>
     Public Sub AQuickSearchThatMatchesNothingEmptiesTheListAndTheNutrients()
         Ui.Run(Sub()
-                   Ui.StartTrial()
-                   Ui.Choose("Nutrition", "Food Composition")
-                   Ui.Forms.sn_main.cb_fd_group.SelectedValue = "0900"
+                   ChooseFruits()
                    Ui.Forms.sn_main.lb_food_item.SelectedValue = "09040"
 
                    Type(Ui.Forms.sn_main.txt_quick_search, "zzz")
@@ -70,6 +64,12 @@ Public Class FoodCompositionTests
                        Assert.Empty(.lv_nutri_details.Items)
                    End With
                End Sub)
+    End Sub
+
+    Private Shared Sub ChooseFruits()
+        Ui.StartTrial()
+        Ui.Choose("Nutrition", "Food Composition")
+        Ui.Forms.sn_main.cb_fd_group.SelectedValue = "0900"
     End Sub
 
     ''' <summary>
