@@ -1,6 +1,7 @@
 Public Class sn_animation_216x288
 
     Public local_pic As Image
+    Private str As System.IO.Stream
     ''' <summary>
     ''' Set before showing the form. Load opens the resource "ZenraRen.&lt;name&gt;.gif", and an
     ''' unknown name gives no stream.
@@ -22,7 +23,7 @@ Public Class sn_animation_216x288
         Me.UpdateStyles()
 
         ' Use the Assembly object to convert The resource Into a stream.
-        Dim str As System.IO.Stream = Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("ZenraRen." & local_pic_name & ".gif")
+        str = Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("ZenraRen." & local_pic_name & ".gif")
 
         ' Open The GIF file And get the image from the stream.
         local_pic = System.Drawing.Image.FromStream(str)
@@ -45,6 +46,8 @@ Public Class sn_animation_216x288
 
     Private Sub et_animation_216x288_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         System.Drawing.ImageAnimator.StopAnimate(local_pic, New EventHandler(AddressOf Me.onFrameChanged))
+        local_pic.Dispose()
+        str.Dispose()
     End Sub
 
     ''' <summary>
@@ -53,7 +56,9 @@ Public Class sn_animation_216x288
     ''' </summary>
     Private Sub tmr_216x288_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmr_216x288.Tick
         System.Drawing.ImageAnimator.UpdateFrames(local_pic)
-        Me.CreateGraphics.DrawImage(local_pic, New Point(0, 0))
+        Using l_graphics As Graphics = Me.CreateGraphics
+            l_graphics.DrawImage(local_pic, New Point(0, 0))
+        End Using
         Me.Invalidate()
     End Sub
 End Class

@@ -303,7 +303,7 @@ L0:
         For Each l_tabpage In tc_main.TabPages.Cast(Of TabPage).ToList()
             If l_tabpage.Text = l_node.Text Then
                 l_tabpage.Parent = tc_main
-                tc_hidden.SelectedTab = l_tabpage
+                tc_main.SelectedTab = l_tabpage
             Else
                 l_tabpage.Parent = tc_hidden
             End If
