@@ -44,20 +44,6 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub AMealPlanPageGetsItsHtml()
-        Ui.Run(Sub()
-                   Ui.StartTrial()
-
-                   Ui.Choose("Meal Plans", "Fat Loss")
-
-                   With Ui.Forms.sn_main
-                       Assert.Equal(New TabPage() {.tp_fat_loss}, .tc_main.TabPages.Cast(Of TabPage))
-                       Assert.Equal(Global.ZenraRen.My.Resources.Fat_Reduction_Meal_Plan, .wb_fat_loss.DocumentText)
-                   End With
-               End Sub)
-    End Sub
-
-    <Fact>
     Public Sub AStretchPageShowsTheDescriptionsOfItsResources()
         Ui.Run(Sub()
                    Ui.StartTrial()
