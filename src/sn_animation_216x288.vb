@@ -1,7 +1,7 @@
 Public Class sn_animation_216x288
 
     Public local_pic As Image
-    Private str As System.IO.Stream
+    Private local_pic_stream As System.IO.Stream
     ''' <summary>
     ''' Set before showing the form. Load opens the resource "ZenraRen.&lt;name&gt;.gif", and an
     ''' unknown name gives no stream.
@@ -16,17 +16,17 @@ Public Class sn_animation_216x288
     End Sub
 
 
-    Private Sub et_animation_216x288_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub sn_animation_216x288_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Fixes flickering for animations
         Me.SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.DoubleBuffer Or ControlStyles.UserPaint, True)
         Me.UpdateStyles()
 
         ' Use the Assembly object to convert The resource Into a stream.
-        str = Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("ZenraRen." & local_pic_name & ".gif")
+        local_pic_stream = Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("ZenraRen." & local_pic_name & ".gif")
 
         ' Open The GIF file And get the image from the stream.
-        local_pic = System.Drawing.Image.FromStream(str)
+        local_pic = System.Drawing.Image.FromStream(local_pic_stream)
 
         currentlyAnimating = False
         ' Runs only after the image is loaded. The stream stays open because an image read with
@@ -37,17 +37,17 @@ Public Class sn_animation_216x288
 
     End Sub
 
-    Private Sub et_animation_216x288_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
+    Private Sub sn_animation_216x288_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         ' The client area is 216x310: 288 picture rows sit above the 22-pixel status strip.
         e.Graphics.DrawImage(Me.local_pic, New Point(0, 0))
     End Sub
 
     Private currentlyAnimating As Boolean = False
 
-    Private Sub et_animation_216x288_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub sn_animation_216x288_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         System.Drawing.ImageAnimator.StopAnimate(local_pic, New EventHandler(AddressOf Me.onFrameChanged))
         local_pic.Dispose()
-        str.Dispose()
+        local_pic_stream.Dispose()
     End Sub
 
     ''' <summary>
